@@ -1,0 +1,4 @@
+Public Class Child1
+    Inherits Wisej.Web.Form
+
+End Class

@@ -1,0 +1,4 @@
+Public Class MyDesktop
+    Inherits Wisej.Web.Desktop
+
+End Class
